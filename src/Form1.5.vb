@@ -1,6 +1,5 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-    Public Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Long, ByVal hwndCallback As Long) As Long
 
     'MD5 hash objekt
     'Datotečni stream za čitanje sadržaja datoteke

@@ -53,7 +53,6 @@ Partial Public Class Form1
     ''' String fields start as Nothing, not as an empty string.
     ''' </summary>
     Private tekstina, ime_midi, linija, ime_fajla As String
-    Private helpo_uzo As Boolean
     ''' <summary>
     ''' Color is a structure, so these hold copies. Each is Color.Empty until it is assigned.
     ''' </summary>
@@ -65,19 +64,16 @@ Partial Public Class Form1
     ''' </summary>
     Private md5 As System.Security.Cryptography.MD5CryptoServiceProvider
     Private fs As IO.FileStream
-    Private strHashData As String
     Private HashValue() As Byte
     Private pronadjen_hash, pomsss As String
     Private poms1, poms2 As Integer
     Private preostalih_rjesenja As Integer
     Private koga_sortirati As String
-    Private igra_traje As Boolean
     Private GifImage As GifImage
     Private filePath As String
     Private bigstring As String
     Private lokstring As String
     Private integ, integ1, integ2 As Integer
-    Private handled As Boolean
 
     ''' <summary>
     ''' Friend WithEvents ties Handles clauses to the field. Assigning another control to a

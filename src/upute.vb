@@ -1,0 +1,3 @@
+Public Class upute
+
+End Class
