@@ -357,7 +357,7 @@ Partial Public Class Form1
             lblNagrada.Text = "ODLIČNO, MAJSTORE!!! - SVE STE RIJEŠILI SAMI !"
    
             btnEtaHelpo.Visible = False
-            filePath = IO.Directory.GetCurrentDirectory & "\vatromet.gif"
+            filePath = IO.Path.Combine(IO.Directory.GetCurrentDirectory, "vatromet.gif")
             Dim slika_gif As Image = Image.FromFile(filePath)
             pboxZam.BackgroundImageLayout = ImageLayout.None
             pboxZam.BackgroundImageLayout = ImageLayout.None

@@ -54,6 +54,15 @@ Module Igra
         GetType(Form1).GetField(ime, Skriveno).SetValue(f, vrijednost)
     End Sub
 
+    ''' <summary>The file of the last sound the game played since the last call, or Nothing.</summary>
+    Function Zvuk() As String
+        Dim audio As Microsoft.VisualBasic.Devices.Audio = Global.RENTEVIO.My.MyProject.Computer.Audio
+        Dim svirac As FieldInfo = audio.GetType().GetField("m_Player", Skriveno)
+        Dim zadnji As Media.SoundPlayer = CType(svirac.GetValue(audio), Media.SoundPlayer)
+        svirac.SetValue(audio, Nothing)
+        Return zadnji?.SoundLocation
+    End Function
+
     Function Kocka(ByVal f As Form1, ByVal broj As Integer) As Button
         Return CType(f.groupSlova.Controls("kocka" & broj), Button)
     End Function
