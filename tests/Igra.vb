@@ -31,13 +31,18 @@ Module Igra
         Return f
     End Function
 
+    ''' <summary>Raises the control's (or the timer's) own event, the way the program joins its handlers.</summary>
+    Sub Podigni(ByVal izvor As Object, ByVal dogadjaj As String, ByVal e As EventArgs)
+        izvor.GetType().GetMethod("On" & dogadjaj, Skriveno).Invoke(izvor, {e})
+    End Sub
+
     Sub Klik(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Skriveno).Invoke(c, {EventArgs.Empty})
+        Podigni(c, "Click", EventArgs.Empty)
     End Sub
 
     Sub Tipkaj(ByVal f As Form, ByVal tekst As String)
         For Each znak As Char In tekst
-            GetType(Control).GetMethod("OnKeyPress", Skriveno).Invoke(f, {New KeyPressEventArgs(znak)})
+            Podigni(f, "KeyPress", New KeyPressEventArgs(znak))
         Next
     End Sub
 

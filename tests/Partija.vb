@@ -224,10 +224,9 @@ Public Class Partija
         Assert.True(Vidljiv(f.pboxZam))
         Assert.True(f.Timer1.Enabled)
         Assert.Equal("firework.wav", Zvuk())
-        Dim tik = Sub() GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Timer1, {EventArgs.Empty})
-        tik()
+        Podigni(f.Timer1, "Tick", EventArgs.Empty)
         Dim okvir As Image = f.pboxZam.Image
-        tik()
+        Podigni(f.Timer1, "Tick", EventArgs.Empty)
         Assert.NotNull(okvir)
         Assert.NotSame(okvir, f.pboxZam.Image)
         Assert.False(f.btnEnlistigu.Enabled)

@@ -29,8 +29,7 @@ Public Class Prozori
 
         Klik(f.btnAutoro)
         prozor = Application.OpenForms.OfType(Of Form2).Single()
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
-            prozor.RichTextBox2, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Podigni(prozor.RichTextBox2, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Assert.True(prozor.IsDisposed)
     End Sub
 
@@ -99,10 +98,8 @@ Public Class Prozori
     Public Sub Najmanje_slova_prima_2_do_5_a_inace_javlja_i_uzima_3()
         Dim f As Form1 = NovaForma()
         Assert.False(f.txtMinimumo.Enabled)
-        Dim enter = Sub() GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
-            f.txtMinimumo, {New KeyPressEventArgs(ChrW(13))})
-        Dim izlaz = Sub() GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
-            f.txtMinimumo, {EventArgs.Empty})
+        Dim enter As Action = Sub() Podigni(f.txtMinimumo, "KeyPress", New KeyPressEventArgs(ChrW(13)))
+        Dim izlaz As Action = Sub() Podigni(f.txtMinimumo, "Leave", EventArgs.Empty)
 
         f.txtMinimumo.Text = "5"
         Assert.Empty(Poruke(izlaz))
