@@ -75,14 +75,14 @@ nast4x4:
         viewBig.Items.Clear()
 
         For i = 1 To 16
-            j = random.Next(1, 68)
+            j = random.Next(1, 69)
             If j = 10 Then
-                iii = random.Next(1, 2)
-                If iii = 2 Then j = random.Next(1, 68)
+                iii = random.Next(1, 3)
+                If iii = 2 Then j = random.Next(1, 69)
             End If
 
-            If j < 1 Or j > 68 Then j = random.Next(1, 68) '040810
-            If j < 1 Or j > 68 Then j = random.Next(1, 68) '051910
+            If j < 1 Or j > 68 Then j = random.Next(1, 69) '040810
+            If j < 1 Or j > 68 Then j = random.Next(1, 69) '051910
 
             ' Fill the grid row by row; for example i = 6 goes to row 2, column 2.
             redak = (Int((i - 1) / 4)) + 1
@@ -410,7 +410,7 @@ nast4x4:
         slovo(20) = "R" : slovo(21) = "S" : slovo(22) = "Š" : slovo(23) = "T" : slovo(24) = "U" : slovo(25) = "V" : slovo(26) = "Z" : slovo(27) = "Ž"
         slovo(28) = "A" : slovo(29) = "O" : slovo(30) = "I" : slovo(31) = "E" : slovo(32) = "J" : slovo(33) = "N" : slovo(34) = "S" : slovo(35) = "T" : slovo(36) = "R"
         slovo(37) = "P" : slovo(38) = "K" : slovo(39) = "M" : slovo(40) = "A" : slovo(41) = "O" : slovo(42) = "I" : slovo(43) = "E" : slovo(44) = "U"
-        slovo(45) = "N" : slovo(46) = "A" : slovo(47) = "R" : slovo(48) = "T" : slovo(49) = "D" : slovo(50) = "L" : slovo(50) = "B" : slovo(51) = "V" : slovo(52) = "S"
+        slovo(45) = "N" : slovo(46) = "A" : slovo(47) = "R" : slovo(48) = "T" : slovo(49) = "D" : slovo(50) = "L" : slovo(51) = "V" : slovo(52) = "S"
         slovo(53) = "R" : slovo(54) = "C" : slovo(55) = "Ć" : slovo(56) = "I" : slovo(57) = "A" : slovo(58) = "E" : slovo(59) = "R" : slovo(60) = "T" : slovo(61) = "I"
         slovo(62) = "O" : slovo(63) = "A" : slovo(64) = "I" : slovo(65) = "A" : slovo(66) = "I" : slovo(67) = "A" : slovo(68) = "I"
     End Sub

@@ -359,6 +359,7 @@ Partial Public Class Form1
             btnEtaHelpo.Visible = False
             filePath = IO.Path.Combine(IO.Directory.GetCurrentDirectory, "vatromet.gif")
             Dim slika_gif As Image = Image.FromFile(filePath)
+            slika_gif.Dispose()
             pboxZam.BackgroundImageLayout = ImageLayout.None
             pboxZam.BackgroundImageLayout = ImageLayout.None
             My.Computer.Audio.Play("firework.wav", Microsoft.VisualBasic.AudioPlayMode.Background)
@@ -534,7 +535,7 @@ Partial Public Class Form1
         "Nastojte se pri tome držati ovog standarda." & vbCr & vbCr & _
         "DOBRU ZABAVU!  Autor"
         uputeForma.RichTextBox2.Text = tekstina
-        uputeForma.RichTextBox1.BackColor = Color.Silver
+        uputeForma.RichTextBox2.BackColor = Color.Silver
         uputeForma.lblCover.Visible = True
         uputeForma.lblCover.BringToFront()
     End Sub

@@ -171,8 +171,8 @@ Partial Public Class Form1
         lblVorto.BackColor = boja_prozora
         ' If the new background equals the text colour, it falls back to black. If the text itself
         ' is black, the second check then switches it to white.
-        If lblVorto.BackColor.ToString = lblVorto.ForeColor.ToString Then lblVorto.BackColor = Color.Black
-        If lblVorto.BackColor.ToString = lblVorto.ForeColor.ToString Then lblVorto.BackColor = Color.White
+        If lblVorto.BackColor.ToArgb = lblVorto.ForeColor.ToArgb Then lblVorto.BackColor = Color.Black
+        If lblVorto.BackColor.ToArgb = lblVorto.ForeColor.ToArgb Then lblVorto.BackColor = Color.White
     End Sub
 
     Private Sub btnBojaDugmica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBojaDugmica.Click
@@ -241,76 +241,79 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub Procitaj_ini()
         oRead = File.OpenText("rentevio.ini")
-        While oRead.Peek <> -1 ' dok ne dođe do dna
-            linija = oRead.ReadLine ' pokupila prvu liniju
-            If linija.Substring(0, 1) <> "'" Then
-                If linija.Substring(0, 9) = "miditext=" Then cmbMidi.Text = linija.Substring(9, linija.Length - 9)
-                minimum_slova = 4
-                If linija.Substring(0, 9) = "podloga =" Then
-                    Me.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
-                    lblHint2.BackColor = Me.BackColor
-                End If
-                If linija.Substring(0, 9) = "tekst   =" Then
-                    Me.ForeColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
-                    lblHint2.ForeColor = Me.ForeColor
-                    viewBig.ForeColor = Me.ForeColor
-                End If
-                If linija.Substring(0, 9) = "dugmici =" Then
-                    ' btnTrenutni carries the loaded colour into the shared painting routines, so
-                    ' after loading it holds the last colour applied this way.
-                    btnTrenutni.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
-                    ' Obojaj_dugmice also colours btnEnlistigu and btnFor. The "rijec" and
-                    ' "odbaci" lines written after this one therefore override it, so the order of
-                    ' lines in the file matters.
-                    Obojaj_dugmice()
-                End If
-                If linija.Substring(0, 9) = "kvadrati=" Then
-                    btnTrenutni.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
-                    boja_kvadrata = btnTrenutni.BackColor
-                    obojaj_kvadrate()
-                End If
-                If linija.Substring(0, 9) = "prozori =" Then
-                    btnTrenutni.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
-                    boja_prozora = btnTrenutni.BackColor
-                    Obojaj_prozore()
-                End If
-                If linija.Substring(0, 9) = "rijec   =" Then _
-                btnEnlistigu.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
-                If linija.Substring(0, 9) = "odbaci  =" Then _
-                btnFor.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
-                If linija.Substring(0, 9) = "klik    =" Then
-                    If linija.Substring(9, linija.Length - 9) = "1" Then
-                        chkKlik.Checked = True
-                    Else
-                        chkKlik.Checked = False
+        Try
+            While oRead.Peek <> -1 ' dok ne dođe do dna
+                linija = oRead.ReadLine.PadRight(9) ' pokupila prvu liniju
+                If linija.Substring(0, 1) <> "'" Then
+                    If linija.Substring(0, 9) = "miditext=" Then cmbMidi.Text = linija.Substring(9, linija.Length - 9)
+                    minimum_slova = 4
+                    If linija.Substring(0, 9) = "podloga =" Then
+                        Me.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
+                        lblHint2.BackColor = Me.BackColor
+                    End If
+                    If linija.Substring(0, 9) = "tekst   =" Then
+                        Me.ForeColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
+                        lblHint2.ForeColor = Me.ForeColor
+                        viewBig.ForeColor = Me.ForeColor
+                    End If
+                    If linija.Substring(0, 9) = "dugmici =" Then
+                        ' btnTrenutni carries the loaded colour into the shared painting routines, so
+                        ' after loading it holds the last colour applied this way.
+                        btnTrenutni.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
+                        ' Obojaj_dugmice also colours btnEnlistigu and btnFor. The "rijec" and
+                        ' "odbaci" lines written after this one therefore override it, so the order of
+                        ' lines in the file matters.
+                        Obojaj_dugmice()
+                    End If
+                    If linija.Substring(0, 9) = "kvadrati=" Then
+                        btnTrenutni.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
+                        boja_kvadrata = btnTrenutni.BackColor
+                        obojaj_kvadrate()
+                    End If
+                    If linija.Substring(0, 9) = "prozori =" Then
+                        btnTrenutni.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
+                        boja_prozora = btnTrenutni.BackColor
+                        Obojaj_prozore()
+                    End If
+                    If linija.Substring(0, 9) = "rijec   =" Then _
+                    btnEnlistigu.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
+                    If linija.Substring(0, 9) = "odbaci  =" Then _
+                    btnFor.BackColor = Color.FromArgb(CInt(linija.Substring(9, linija.Length - 9)))
+                    If linija.Substring(0, 9) = "klik    =" Then
+                        If linija.Substring(9, linija.Length - 9) = "1" Then
+                            chkKlik.Checked = True
+                        Else
+                            chkKlik.Checked = False
+                        End If
+                    End If
+                    If linija.Substring(0, 9) = "valid   =" Then
+                        If linija.Substring(9, linija.Length - 9) = "1" Then
+                            chkValid.Checked = True
+                        Else
+                            chkValid.Checked = False
+                        End If
+                    End If
+                    If linija.Substring(0, 9) = "pjesma  =" Then
+                        If linija.Substring(9, linija.Length - 9) = "1" Then
+                            chkNagradnaMelodija.Checked = True
+                        Else
+                            chkNagradnaMelodija.Checked = False
+                        End If
+                    End If
+                    If linija.Substring(0, 9) = "obrub   =" Then
+                        If linija.Substring(9, linija.Length - 9) = "1" Then
+                            chkObrub.Checked = True
+                        Else
+                            chkObrub.Checked = False
+                        End If
+                        ' Button borders are refreshed as soon as the checkbox changes.
+                        Call sredi_obrube_buttona()
                     End If
                 End If
-                If linija.Substring(0, 9) = "valid   =" Then
-                    If linija.Substring(9, linija.Length - 9) = "1" Then
-                        chkValid.Checked = True
-                    Else
-                        chkValid.Checked = False
-                    End If
-                End If
-                If linija.Substring(0, 9) = "pjesma  =" Then
-                    If linija.Substring(9, linija.Length - 9) = "1" Then
-                        chkNagradnaMelodija.Checked = True
-                    Else
-                        chkNagradnaMelodija.Checked = False
-                    End If
-                End If
-                If linija.Substring(0, 9) = "obrub   =" Then
-                    If linija.Substring(9, linija.Length - 9) = "1" Then
-                        chkObrub.Checked = True
-                    Else
-                        chkObrub.Checked = False
-                    End If
-                    ' Button borders are refreshed as soon as the checkbox changes.
-                    Call sredi_obrube_buttona()
-                End If
-            End If
-        End While
-        Call oRead.Close()
+            End While
+        Finally
+            Call oRead.Close()
+        End Try
     End Sub
 
     Private Sub txtMinimumo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMinimumo.KeyPress

@@ -27,7 +27,7 @@ Partial Public Class Form1
     ''' this form.
     ''' </summary>
     Public Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal _
-    uReturnLength As Long, ByVal hwndCallback As Long) As Long
+    uReturnLength As Integer, ByVal hwndCallback As IntPtr) As Integer
 
 
     ''' <summary>
