@@ -394,7 +394,7 @@ Partial Public Class Form1
         pboxZam.Image = Me.GifImage.GetNextFrame()
     End Sub
 
-    Private Sub bntValidNE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidNE.Click
+    Private Sub btnValidNE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidNE.Click
         pnlRegula.Visible = False
         Pocisti_rijec()
     End Sub
@@ -402,13 +402,13 @@ Partial Public Class Form1
     ''' <summary>
     ''' This is the first confirmation step; pnlRegula2 asks again before the word is stored.
     ''' </summary>
-    Private Sub bntValidOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidOK.Click
+    Private Sub btnValidOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidOK.Click
         pnlRegula.Visible = False
         pnlRegula2.Visible = True
         lblIsValid2.Text = "JESTE LI SIGURNI da je: " & lblVorto.Text & " ispravna riječ?"
     End Sub
 
-    Private Sub bntValidNE2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidNe2.Click
+    Private Sub btnValidNe2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidNe2.Click
         pnlRegula.Visible = False
         pnlRegula2.Visible = False
         Pocisti_rijec()
@@ -418,7 +418,7 @@ Partial Public Class Form1
     ''' This is the second confirmation. It appends the word to RJECNIK.txt and counts it as a found
     ''' solution.
     ''' </summary>
-    Private Sub bntValidOK2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidOK2.Click
+    Private Sub btnValidOK2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidOK2.Click
         pnlRegula.Visible = False
         pnlRegula2.Visible = False
         '------------------------------------------------------------------------------------------------Postupak dodavanja nove rijeci
@@ -508,7 +508,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Opens the help form and fills its two text boxes; vbCr breaks the lines.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelpo.Click
+    Private Sub btnHelpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelpo.Click
         Dim uputeForma As New upute
         uputeForma.Show()
         tekstina = "   W I J U G A   je logička igra riječima hrvatskog jezika." & vbCr & _

@@ -67,7 +67,7 @@ Partial Public Class Form1
         btnTrenutni.BackColor = Button31.BackColor
     End Sub
 
-    Private Sub Butto32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         btnTrenutni.BackColor = Button32.BackColor
     End Sub
 
@@ -116,7 +116,7 @@ Partial Public Class Form1
         lblHint2.BackColor = btnTrenutni.BackColor
     End Sub
 
-    Private Sub btnKrajOpcije_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpcijeKraj.Click
+    Private Sub btnOpcijeKraj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpcijeKraj.Click
         pnlOpcije.Visible = False
     End Sub
 
@@ -349,7 +349,7 @@ Partial Public Class Form1
         Call Dodijeli_minimum()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         btnTrenutni.BackColor = Button1.BackColor
     End Sub
     ''' <summary>

@@ -1,6 +1,6 @@
 Partial Public Class Form2
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_autor_kraj.Click
+    Private Sub btn_autor_kraj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_autor_kraj.Click
         Me.Close()
     End Sub
 
