@@ -15,18 +15,10 @@ Partial Public Class Form1
         lblNagrada.Text = ""
         Timer1.Enabled = False
 
-        Dim nReturn As String
-        Dim sReturnString As String
-
         ' Send STOP and then CLOSE to the MCI device named alias, so sound from the last game does
         ' not carry over.
-        nReturn = "STOP alias"
-        sReturnString = CStr(0&)
-        mciSendString(nReturn, sReturnString, 0&, 0&)
-
-        nReturn = "CLOSE alias"
-        sReturnString = CStr(0&)
-        mciSendString(nReturn, sReturnString, 0&, 0&)
+        mciSendString("STOP alias", 0, 0, 0)
+        mciSendString("CLOSE alias", 0, 0, 0)
 
 ' Deal grids until one has a solution, giving up after 20 tries so a bad dictionary cannot loop
 ' forever.

@@ -214,24 +214,24 @@ Partial Public Class Form1
         oWrite.WriteLine("rijec   =" & CStr(btnEnlistigu.BackColor.ToArgb))
         oWrite.WriteLine("odbaci  =" & CStr(btnFor.BackColor.ToArgb))
         If chkKlik.Checked = True Then
-            oWrite.WriteLine("klik    =" & CStr(1))
+            oWrite.WriteLine("klik    =1")
         Else
-            oWrite.WriteLine("klik    =" & CStr(0))
+            oWrite.WriteLine("klik    =0")
         End If
         If chkValid.Checked = True Then
-            oWrite.WriteLine("valid   =" & CStr(1))
+            oWrite.WriteLine("valid   =1")
         Else
-            oWrite.WriteLine("valid   =" & CStr(0))
+            oWrite.WriteLine("valid   =0")
         End If
         If chkNagradnaMelodija.Checked = True Then
-            oWrite.WriteLine("pjesma  =" & CStr(1))
+            oWrite.WriteLine("pjesma  =1")
         Else
-            oWrite.WriteLine("pjesma  =" & CStr(0))
+            oWrite.WriteLine("pjesma  =0")
         End If
         If chkObrub.Checked = True Then
-            oWrite.WriteLine("obrub   =" & CStr(1))
+            oWrite.WriteLine("obrub   =1")
         Else
-            oWrite.WriteLine("obrub   =" & CStr(0))
+            oWrite.WriteLine("obrub   =0")
         End If
         oWrite.Close()
         pnlOpcije.Visible = False
@@ -330,7 +330,7 @@ Partial Public Class Form1
     Public Sub Dodijeli_minimum()
         If Not IsNumeric(txtMinimumo.Text) Then
             MessageBox.Show("To nije broj. " & Chr(13) & Chr(13) & "Program sam zadaje: 3")
-            txtMinimumo.Text = CStr(3)
+            txtMinimumo.Text = "3"
             minimum_slova = 3
             Exit Sub
         End If
@@ -338,7 +338,7 @@ Partial Public Class Form1
         If num1 < 2 Or num1 > 5 Then
 
             MessageBox.Show("Broj nije između 2 i 5." & Chr(13) & Chr(13) & "Program sam zadaje: 3")
-            txtMinimumo.Text = CStr(3)
+            txtMinimumo.Text = "3"
             minimum_slova = 3
             Exit Sub
         End If
@@ -378,7 +378,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnEtaHelpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEtaHelpo.Click
-        Dim vrime As Date
         Dim gen As Random
 
         If koliko_rjesenja = 0 Then
@@ -427,16 +426,15 @@ Partial Public Class Form1
             End If
         Next
         '----napravi random--------
-        vrime = Now()
         ' The seed is the current millisecond, so there are only 1000 possible seeds, from 0 to
         ' 999.
-        gen = New Random(vrime.Millisecond)
+        gen = New Random(Now.Millisecond)
         ' Next excludes its upper bound, so the result is 1 to neotkrivenih, and the index below
         ' subtracts 1 to make it zero-based.
-        pom1 = gen.Next(1, neotkrivenih + 1) + 0
+        pom1 = gen.Next(1, neotkrivenih + 1)
         lblHint2.Visible = True
         ' Only the first two letters of the chosen unfound word are shown, followed by "...".
-        lblHint2.Text = viewPomocni.Items((pom1 - 1) + 0).Text.Substring(0, 2) & "..."
+        lblHint2.Text = viewPomocni.Items(pom1 - 1).Text.Substring(0, 2) & "..."
     End Sub
 
     ''' <summary>
