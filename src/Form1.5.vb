@@ -376,13 +376,13 @@ nast4x4:
     End Sub
 
     Public Sub Hak_slika()
-        MessageBox.Show("Datoteka sa slikom je oštećena ili (zlo)namjerno mijenjana!" & Chr(13) & Chr(13) & "Nabavite ispravnu / originalnu verziju ove igre!")
+        MessageBox.Show("Datoteka sa slikom je oštećena ili (zlo)namjerno mijenjana!" & vbCr & vbCr & "Nabavite ispravnu / originalnu verziju ove igre!")
         ' Close the form, then end the application, so no other form keeps the program running.
         Me.Close()
         Application.Exit()
     End Sub
     Public Sub Hak_glazba()
-        MessageBox.Show("Datoteka s glazbom je oštećena ili (zlo)namjerno mijenjana!" & Chr(13) & Chr(13) & "Nabavite ispravnu / originalnu verziju ove igre!")
+        MessageBox.Show("Datoteka s glazbom je oštećena ili (zlo)namjerno mijenjana!" & vbCr & vbCr & "Nabavite ispravnu / originalnu verziju ove igre!")
         Me.Close()
         Application.Exit()
     End Sub
@@ -442,9 +442,9 @@ nast4x4:
           "RENTEVIO 3.5 -  Poruka autora"
         f2.Show()
         f2.RichTextBox1.ReadOnly = True
-        f2.RichTextBox1.Text = "" & Chr(13) & "RENTEVIO 3.5  -  Logička igra riječima na hrvatskom jeziku" & Chr(13) & Chr(13) & _
+        f2.RichTextBox1.Text = "" & vbCr & "RENTEVIO 3.5  -  Logička igra riječima na hrvatskom jeziku" & vbCr & vbCr & _
                                "         Autor:  Marko Perić (Zelengrad, Hrvatska)"
-        f2.RichTextBox2.Text = "" & Chr(13) & "IGRA JE BESPLATNA i SVIMA NEK JE NA VESELJE!" & Chr(13) & _
+        f2.RichTextBox2.Text = "" & vbCr & "IGRA JE BESPLATNA i SVIMA NEK JE NA VESELJE!" & vbCr & _
                                "     Možete je igrati i poklanjati, samo ne prodavati."
         f2.RichTextBox3.Text = ""
         f2.RichTextBox4.Text = "   Pozdrav iz Zelengrada!"

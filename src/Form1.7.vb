@@ -127,9 +127,8 @@ Partial Public Class Form1
         ' btnLaznjak gets the text colour for both its background and its border.
         btnLaznjak.BackColor = btnTrenutni.BackColor
         btnLaznjak.FlatAppearance.BorderColor = btnTrenutni.BackColor
-        ' The options panel text is kept opaque black (alpha 255, RGB 0) whatever text colour is
-        ' chosen.
-        pnlOpcije.ForeColor = Color.FromArgb(-16777216)
+        ' The options panel text is kept black whatever text colour is chosen.
+        pnlOpcije.ForeColor = Color.Black
     End Sub
 
     Private Sub BtnBojaKvadrata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBojaKvadrata.Click
@@ -319,7 +318,7 @@ Partial Public Class Form1
     Private Sub txtMinimumo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMinimumo.KeyPress
         ' Only Enter triggers validation here. Leaving the box validates again, but a bad value
         ' has already been replaced with 3, so the second check passes without a message.
-        If e.KeyChar <> Microsoft.VisualBasic.ChrW(13) Then Exit Sub
+        If e.KeyChar <> vbCr Then Exit Sub
 
         Call Dodijeli_minimum()
     End Sub
@@ -329,7 +328,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub Dodijeli_minimum()
         If Not IsNumeric(txtMinimumo.Text) Then
-            MessageBox.Show("To nije broj. " & Chr(13) & Chr(13) & "Program sam zadaje: 3")
+            MessageBox.Show("To nije broj. " & vbCr & vbCr & "Program sam zadaje: 3")
             txtMinimumo.Text = "3"
             minimum_slova = 3
             Exit Sub
@@ -337,7 +336,7 @@ Partial Public Class Form1
         num1 = CInt(txtMinimumo.Text)
         If num1 < 2 Or num1 > 5 Then
 
-            MessageBox.Show("Broj nije između 2 i 5." & Chr(13) & Chr(13) & "Program sam zadaje: 3")
+            MessageBox.Show("Broj nije između 2 i 5." & vbCr & vbCr & "Program sam zadaje: 3")
             txtMinimumo.Text = "3"
             minimum_slova = 3
             Exit Sub
@@ -528,12 +527,12 @@ Partial Public Class Form1
                     ' A line break follows every fifth word. At 5, Truncate(5/5)*5 = 5 matches. At
                     ' 7, Truncate(7/5)*5 = 5 does not.
                     If Math.Truncate(integ / 5) * 5 = integ Then
-                        bigstring = bigstring + Chr(13)
+                        bigstring = bigstring + vbCr
                     End If
                 Next
                 ' With no solutions nothing is shown, but the keyword is still consumed.
                 If koliko_rjesenja > 0 Then
-                    MsgBox("RJEŠENJA: " & Chr(13) & bigstring)
+                    MsgBox("RJEŠENJA: " & vbCr & bigstring)
                 End If
                 helpstring = ""
                 Exit Sub
